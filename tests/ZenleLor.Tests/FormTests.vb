@@ -42,6 +42,10 @@ Public Class FormTests
         Return Enumerable.Range(2, 32).Select(Function(id) Find(form, "_LabelPS_" & id).Text).ToArray()
     End Function
 
+    Public Shared Sub Choose(ByVal form As Form, ByVal language As String)
+        CType(Find(form, "GroupList"), ComboBox).SelectedItem = language
+    End Sub
+
     Private Shared Function Line(ParamArray first As String()) As String
         Return String.Join("|", first.Concat(Enumerable.Range(first.Length + 2, 32 - first.Length).Select(Function(id) "T" & id)))
     End Function
@@ -53,9 +57,10 @@ Public Class FormTests
         File.WriteAllText(Path.Combine(Config, "German"), Line("Druckdatum", "Geändert") & vbCrLf)
         File.WriteAllText(Path.Combine(Config, "treport"), "5|Total|Summe" & vbCrLf & "34|x|Nein" & vbCrLf & "1|x|Nein" & vbCrLf)
         Using form = OpenForm()
-            Assert.Equal("Printed Date", Labels(form)(0))
-            Assert.Equal("Customized", Labels(form)(31))
-            Assert.True(Labels(form).All(Function(text) text <> ""))
+            Dim captions = Labels(form)
+            Assert.Equal("Printed Date", captions(0))
+            Assert.Equal("Customized", captions(31))
+            Assert.True(captions.All(Function(text) text <> ""))
             Assert.NotEqual("", Find(form, "LabelPopup").Text)
             Assert.Equal("German", Find(form, "GroupList").Text)
             Assert.Equal("Druckdatum", Box(form, 2))
@@ -72,16 +77,15 @@ Public Class FormTests
         Directory.CreateDirectory(Path.Combine(Config, "Report"))
         File.WriteAllText(Path.Combine(Config, "Report", "Spanish.txt"), Line("Fecha") & vbCrLf)
         Using form = OpenForm()
-            Dim list = CType(Find(form, "GroupList"), ComboBox)
-            list.SelectedItem = "French"
+            Choose(form, "French")
             Assert.Equal("Date d'impression", Box(form, 2))
             Assert.Equal("T3", Box(form, 3))
             Assert.Equal("T33", Box(form, 33))
             ' Without Config\Spanish, Config\Report\Spanish.txt is read.
-            list.SelectedItem = "Spanish"
+            Choose(form, "Spanish")
             Assert.Equal("Fecha", Box(form, 2))
             ' Neither file: the boxes are cleared.
-            list.SelectedItem = "Italian"
+            Choose(form, "Italian")
             Assert.True(Enumerable.Range(2, 32).All(Function(id) Box(form, id) = ""))
         End Using
     End Sub
@@ -105,7 +109,7 @@ Public Class FormTests
         ResetConfig()
         Dim form = OpenForm()
         Find(form, "_TextPN_2").Text = "Druckdatum"
-        CType(Find(form, "GroupList"), ComboBox).SelectedItem = "German"
+        Choose(form, "German")
         CType(Find(form, "Cancel"), Button).PerformClick()
         Application.DoEvents()
         Assert.True(form.IsDisposed)

@@ -40,10 +40,6 @@ Public Class SaveTests
         Return File.ReadAllText(Path.Combine(Config, name))
     End Function
 
-    Private Shared Sub Choose(ByVal form As Form, ByVal language As String)
-        CType(Find(form, "GroupList"), ComboBox).SelectedItem = language
-    End Sub
-
     Private Shared Sub PressOK(ByVal form As Form)
         CType(Find(form, "Save"), Button).PerformClick()
         Application.DoEvents()
