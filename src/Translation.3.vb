@@ -17,11 +17,10 @@ Partial Public Class Translation
         Dim i, sTemp, sCon, SqlStr As String
         Dim rs1 As New ADODB.Recordset
 
-        ' With this in effect, a failing file or database step does not stop the save. Execution
-        ' moves to the next statement, so the form can still close after a write that did not
-        ' happen.
-        On Error Resume Next
-        ' This is restored to the default cursor on both exit paths, just before the form closes.
+        ' A failing file or database step stops the save: SaveFailed below shows the error and
+        ' keeps the form open, and the Report change is rolled back so the earlier row stays.
+        On Error GoTo SaveFailed
+        ' This is restored to the default cursor on every exit path.
         Cursor = Cursors.WaitCursor
 
         'Save SQL Changes
@@ -74,6 +73,7 @@ Partial Public Class Translation
             sCon = sCon & "C:\Temp\report.mdb"
             tCon.ConnectionString = sCon
             tCon.Open()
+            tCon.BeginTrans()
             ' Clearing before the insert keeps exactly one caption row in Report.
             SqlStr = "DELETE * FROM Report"
             tCmd.CommandText = SqlStr
@@ -93,6 +93,7 @@ Partial Public Class Translation
             tCmd.CommandText = SqlStr
             tCmd.ActiveConnection = tCon
             tCmd.Execute()
+            tCon.CommitTrans()
 
             tCmd = Nothing
             tCon.Close()
@@ -214,6 +215,7 @@ Partial Public Class Translation
         sCon = sCon & "C:\Temp\report.mdb"
         tCon.ConnectionString = sCon
         tCon.Open()
+        tCon.BeginTrans()
         ' The table is emptied again before the single insert, so a second save replaces the row
         ' rather than adding one.
         SqlStr = "DELETE * FROM Report"
@@ -251,6 +253,7 @@ Partial Public Class Translation
         tCmd.CommandText = SqlStr
         tCmd.ActiveConnection = tCon
         tCmd.Execute()
+        tCon.CommitTrans()
 
         ' The command and connection are released before the form closes. This cleanup matches the
         ' early-return path above.
@@ -261,6 +264,16 @@ Partial Public Class Translation
 
         Cursor = Cursors.Default 'vbDefault
         Me.Close()
+        Exit Sub
+
+SaveFailed:
+        FileClose()
+        If tCon.State = 1 Then
+            tCon.RollbackTrans()
+            tCon.Close()
+        End If
+        Cursor = Cursors.Default
+        MsgBox("Save Failed: " & Err.Description)
     End Sub
 
 End Class

@@ -10,6 +10,7 @@ Namespace ADODB
     Public Class Connection
         Public Property ConnectionString As String
         Friend Database As SqliteConnection
+        Private Transaction As SqliteTransaction
 
         Public Sub Open()
             Dim path As String = Regex.Match(ConnectionString, "Data Source=([^;]*)", RegexOptions.IgnoreCase).Groups(1).Value.Trim()
@@ -28,6 +29,25 @@ Namespace ADODB
         Public Sub Close()
             Database.Close()
             Database = Nothing
+        End Sub
+
+        ' adStateOpen (1) while open, adStateClosed (0) otherwise.
+        Public ReadOnly Property State As Integer
+            Get
+                Return If(Database Is Nothing, 0, 1)
+            End Get
+        End Property
+
+        Public Sub BeginTrans()
+            Transaction = Database.BeginTransaction()
+        End Sub
+
+        Public Sub CommitTrans()
+            Transaction.Commit()
+        End Sub
+
+        Public Sub RollbackTrans()
+            Transaction.Rollback()
         End Sub
     End Class
 

@@ -105,14 +105,42 @@ Public Class SaveTests
         Assert.False(File.Exists(Path.Combine(Config, "German")))
     End Sub
 
-    <Fact>
-    Public Sub WithoutTheDatabaseTheFilesAreStillWrittenAndNoDatabaseIsMade()
-        File.Delete(Database)
-        Dim form = OpenForm()
-        Choose(form, "French")
-        Find(form, "_TextPN_2").Text = "Date"
-        PressOK(form)
+    ' OK on a failing save: the message box it shows is read and closed, and the form stays open.
+    Private Shared Function PressOKAndReadTheError(ByVal form As Form) As String
+        Dim shown As String = Nothing
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToArray()
+                                           shown = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
+                                           dialog.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            CType(Find(form, "Save"), Button).PerformClick()
+        End Using
+        Assert.False(form.IsDisposed)
+        Return shown
+    End Function
 
+    <Fact>
+    Public Sub AFailedDatabaseStepIsShownAndKeepsTheFormAndTheSavedRow()
+        ' A Report table of an earlier schema, without Customized, holding a saved row: the insert
+        ' fails after the delete.
+        Using connection = New SqliteConnection("Data Source=" & Database), cmd = connection.CreateCommand()
+            connection.Open()
+            cmd.CommandText = "ALTER TABLE Report DROP COLUMN Customized; INSERT INTO Report VALUES ('Druckdatum'" & String.Concat(Enumerable.Repeat(", ''", 30)) & ")"
+            cmd.ExecuteNonQuery()
+        End Using
+        Using form = OpenForm()
+            Choose(form, "French")
+            Find(form, "_TextPN_2").Text = "Date"
+            Assert.StartsWith("Save Failed: ", PressOKAndReadTheError(form))
+            Assert.Equal("Druckdatum", Assert.Single(Rows())(0))
+
+            ' Without the database the settings files are still written and no database is made.
+            File.Delete(Database)
+            Assert.StartsWith("Save Failed: Could not find file", PressOKAndReadTheError(form))
+        End Using
         Assert.Equal("French|" & vbCrLf, Read("language"))
         Assert.StartsWith("Date|", Read("French"))
         Assert.False(File.Exists(Database))
