@@ -46,10 +46,12 @@ Partial Public Class Translation
 
                 ' The cursor is reset here because Exit Sub skips the reset after the loop.
                 Me.Cursor = Cursors.Default
+                oCR.Close()
                 Exit Sub
             End If
         Next
         Me.Cursor = Cursors.Default
+        oCR.Close()
     End Sub
     Private Function GetConnectionInfo() As CrystalDecisions.Shared.ConnectionInfo
         Dim myConnectionInfo As New CrystalDecisions.Shared.ConnectionInfo

@@ -27,6 +27,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 If line.Trim() <> "" Then Database.Tables.Add(New Table(line.Trim()))
             Next
         End Sub
+
+        ' Releases what Load read.
+        Public Sub Close()
+            Database.Tables.Clear()
+        End Sub
     End Class
 
     Public Class Database
