@@ -15,9 +15,13 @@ Public Class SaveTests
         Environment.SetEnvironmentVariable("ZENLELOR_DRIVES", Drives)
         Directory.CreateDirectory(Path.GetDirectoryName(Database))
         File.Delete(Database)
+        Execute(File.ReadAllText(Path.Combine(Path.GetDirectoryName(Config), "Database", "report.sql")))
+    End Sub
+
+    Private Shared Sub Execute(ByVal sql As String)
         Using connection = New SqliteConnection("Data Source=" & Database), cmd = connection.CreateCommand()
             connection.Open()
-            cmd.CommandText = File.ReadAllText(Path.Combine(Path.GetDirectoryName(Config), "Database", "report.sql"))
+            cmd.CommandText = sql
             cmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -126,11 +130,7 @@ Public Class SaveTests
     Public Sub AFailedDatabaseStepIsShownAndKeepsTheFormAndTheSavedRow()
         ' A Report table of an earlier schema, without Customized, holding a saved row: the insert
         ' fails after the delete.
-        Using connection = New SqliteConnection("Data Source=" & Database), cmd = connection.CreateCommand()
-            connection.Open()
-            cmd.CommandText = "ALTER TABLE Report DROP COLUMN Customized; INSERT INTO Report VALUES ('Druckdatum'" & String.Concat(Enumerable.Repeat(", ''", 30)) & ")"
-            cmd.ExecuteNonQuery()
-        End Using
+        Execute("ALTER TABLE Report DROP COLUMN Customized; INSERT INTO Report VALUES ('Druckdatum'" & String.Concat(Enumerable.Repeat(", ''", 30)) & ")")
         Using form = OpenForm()
             Choose(form, "French")
             Find(form, "_TextPN_2").Text = "Date"
