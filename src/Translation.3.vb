@@ -16,6 +16,7 @@ Partial Public Class Translation
         Dim tCmd As New ADODB.Command
         Dim i, sTemp, sCon, SqlStr As String
         Dim rs1 As New ADODB.Recordset
+        Dim bDoubled As Boolean
 
         ' A failing file or database step stops the save: SaveFailed below shows the error and
         ' keeps the form open, and the Report change is rolled back so the earlier row stays.
@@ -168,7 +169,7 @@ Partial Public Class Translation
         ' Single quotes are doubled only after both files are written. This way the files hold the
         ' raw text, while the SQL literals built from these boxes below get escaped quotes. Moving
         ' this block earlier would write doubled quotes into the files. The box text itself is
-        ' changed, but the form closes at the end.
+        ' changed: the form closes at the end, or SaveFailed halves the quotes again.
         If InStr(Trim(_TextPN_2.Text), "'") <> 0 Then _TextPN_2.Text = Replace(Trim(_TextPN_2.Text), "'", "''")
         If InStr(Trim(_TextPN_3.Text), "'") <> 0 Then _TextPN_3.Text = Replace(Trim(_TextPN_3.Text), "'", "''")
         If InStr(Trim(_TextPN_4.Text), "'") <> 0 Then _TextPN_4.Text = Replace(Trim(_TextPN_4.Text), "'", "''")
@@ -201,6 +202,7 @@ Partial Public Class Translation
         If InStr(Trim(_TextPN_31.Text), "'") <> 0 Then _TextPN_31.Text = Replace(Trim(_TextPN_31.Text), "'", "''")
         If InStr(Trim(_TextPN_32.Text), "'") <> 0 Then _TextPN_32.Text = Replace(Trim(_TextPN_32.Text), "'", "''")
         If InStr(Trim(_TextPN_33.Text), "'") <> 0 Then _TextPN_33.Text = Replace(Trim(_TextPN_33.Text), "'", "''")
+        bDoubled = True
         ' File 1 stays open through the quote doubling and is closed only here.
         FileClose(1)
 
@@ -271,6 +273,13 @@ SaveFailed:
         If tCon.State = 1 Then
             tCon.RollbackTrans()
             tCon.Close()
+        End If
+        ' The form stays open, so the boxes show the text as typed again and another OK doesn't
+        ' double the quotes twice.
+        If bDoubled Then
+            For Each Box As Control In CompFrame.Controls
+                If Box.Name Like "_TextPN_*" Then Box.Text = Replace(Box.Text, "''", "'")
+            Next
         End If
         Cursor = Cursors.Default
         MsgBox("Save Failed: " & Err.Description)

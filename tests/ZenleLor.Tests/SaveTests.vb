@@ -133,16 +133,17 @@ Public Class SaveTests
         Execute("ALTER TABLE Report DROP COLUMN Customized; INSERT INTO Report VALUES ('Druckdatum'" & String.Concat(Enumerable.Repeat(", ''", 30)) & ")")
         Using form = OpenForm()
             Choose(form, "French")
-            Find(form, "_TextPN_2").Text = "Date"
+            Find(form, "_TextPN_2").Text = "Date d'impression"
             Assert.StartsWith("Save Failed: ", PressOKAndReadTheError(form))
             Assert.Equal("Druckdatum", Assert.Single(Rows())(0))
 
-            ' Without the database the settings files are still written and no database is made.
+            ' Without the database the settings files are still written, with the captions as typed,
+            ' and no database is made.
             File.Delete(Database)
             Assert.StartsWith("Save Failed: Could not find file", PressOKAndReadTheError(form))
         End Using
         Assert.Equal("French|" & vbCrLf, Read("language"))
-        Assert.StartsWith("Date|", Read("French"))
+        Assert.StartsWith("Date d'impression|", Read("French"))
         Assert.False(File.Exists(Database))
     End Sub
 End Class
