@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class Translation
 	Inherits System.Windows.Forms.Form
 	
-	Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub Translation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		Dim fso As Object
 		fso = New Object
 		fso = CreateObject("Scripting.FileSystemObject")
