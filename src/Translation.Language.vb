@@ -5,7 +5,6 @@ Partial Public Class Translation
 	
 	Private Sub Translation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		Dim fso As Object
-		fso = New Object
 		fso = CreateObject("Scripting.FileSystemObject")
 		If fso.FileExists(App_Path & "Config\language") Then
 			'Language Setting
@@ -203,7 +202,6 @@ Partial Public Class Translation
 	Private Sub GroupList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupList.SelectedIndexChanged
 		Dim fso As Object
 		Dim Tline As String
-		fso = New Object
 		On Error Resume Next
 		fso = CreateObject("Scripting.FileSystemObject")
 		If fso.FileExists(App_Path & "Config\" & GroupList.Text) Then
