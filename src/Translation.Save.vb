@@ -15,7 +15,6 @@ Partial Public Class Translation
         Dim tCon As New ADODB.Connection
         Dim tCmd As New ADODB.Command
         Dim i, sTemp, sCon, SqlStr As String
-        Dim rs1 As New ADODB.Recordset
         Dim bDoubled As Boolean
 
         ' A failing file or database step stops the save: SaveFailed below shows the error and

@@ -63,7 +63,4 @@ Namespace ADODB
             End Using
         End Sub
     End Class
-
-    Public Class Recordset
-    End Class
 End Namespace
