@@ -14,7 +14,7 @@ Partial Public Class Translation
     Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save.Click
         Dim tCon As New ADODB.Connection
         Dim tCmd As New ADODB.Command
-        Dim i, sTemp, sCon, SqlStr As String
+        Dim sLine, sTemp, sCon, SqlStr As String
         Dim bDoubled As Boolean
 
         ' A failing file or database step stops the save: SaveFailed below shows the error and
@@ -112,11 +112,11 @@ Partial Public Class Translation
         ' the 32 translations on one pipe-separated line. English and blank groups are served by
         ' the labels.
         If (GroupList.Text <> "") And (GroupList.Text <> "English") Then
-            i = ""
+            sLine = ""
             FileOpen(1, App_Path() & "Config\" & GroupList.Text, OpenMode.Output)
             ' These are read before the quote doubling below, so the file keeps the text exactly
             ' as typed, apart from trimming.
-            i = i & Trim(_TextPN_2.Text) & "|" & Trim(_TextPN_3.Text) & "|" & Trim(_TextPN_4.Text) & "|" & _
+            sLine = sLine & Trim(_TextPN_2.Text) & "|" & Trim(_TextPN_3.Text) & "|" & Trim(_TextPN_4.Text) & "|" & _
                 Trim(_TextPN_5.Text) & "|" & Trim(_TextPN_6.Text) & "|" & Trim(_TextPN_7.Text) & "|" & _
                 Trim(_TextPN_8.Text) & "|" & Trim(_TextPN_9.Text) & "|" & Trim(_TextPN_10.Text) & "|" & _
                 Trim(_TextPN_11.Text) & "|" & Trim(_TextPN_12.Text) & "|" & Trim(_TextPN_13.Text) & "|" & Trim(_TextPN_14.Text) & "|" & _
@@ -125,7 +125,7 @@ Partial Public Class Translation
                 Trim(_TextPN_23.Text) & "|" & Trim(_TextPN_24.Text) & "|" & Trim(_TextPN_25.Text) & "|" & Trim(_TextPN_26.Text) & "|" & _
                 Trim(_TextPN_27.Text) & "|" & Trim(_TextPN_28.Text) & "|" & Trim(_TextPN_29.Text) & "|" & Trim(_TextPN_30.Text) & "|" & _
                 Trim(_TextPN_31.Text) & "|" & Trim(_TextPN_32.Text) & "|" & Trim(_TextPN_33.Text)
-            PrintLine(1, i)
+            PrintLine(1, sLine)
             FileClose(1)
         End If
 
