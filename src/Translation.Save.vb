@@ -14,7 +14,7 @@ Partial Public Class Translation
     Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save.Click
         Dim tCon As New ADODB.Connection
         Dim tCmd As New ADODB.Command
-        Dim sLine, sTemp, sCon, SqlStr As String
+        Dim sLine, sAccess, sCon, SqlStr As String
         Dim bDoubled As Boolean
 
         ' A failing file or database step stops the save: SaveFailed below shows the error and
@@ -25,15 +25,15 @@ Partial Public Class Translation
 
         'Save SQL Changes
         FileOpen(2, App_Path() & "Config\sqlsetting", OpenMode.Output)
-        sTemp = ""
+        sAccess = ""
         If AccessSel.Checked = True Then
-            sTemp = "1"
+            sAccess = "1"
         Else
-            sTemp = "0"
+            sAccess = "0"
         End If
         ' One line of six fields, the Access flag first, for example "1|a|b|c|d|e". The order of
         ' the boxes is the order readers of sqlsetting get.
-        PrintLine(2, sTemp & "|" & Trim(TextBox1.Text) & "|" & Trim(TextBox2.Text) & "|" & _
+        PrintLine(2, sAccess & "|" & Trim(TextBox1.Text) & "|" & Trim(TextBox2.Text) & "|" & _
             Trim(TextBox3.Text) & "|" & Trim(TextBox4.Text) & "|" & Trim(TextBox5.Text))
         FileClose(2)
 
