@@ -1,7 +1,3 @@
-Imports VB = Microsoft.VisualBasic
-
-Imports ADODB
-
 Partial Public Class Translation
     Inherits System.Windows.Forms.Form
 

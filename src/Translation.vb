@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports ADODB
 Partial Public Class Translation
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
