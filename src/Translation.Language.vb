@@ -124,77 +124,77 @@ Partial Public Class Translation
 	''' Next, a line with fewer than 32 fields leaves the remaining boxes holding their earlier
 	''' text.
 	''' </summary>
-	Private Sub FillTextBox(ByVal temp As String)
+	Private Sub FillTextBox(ByVal Tline As String)
 		On Error Resume Next
 		Dim x As Integer
-		Dim temp2() As String
-		temp2 = Split(temp, "|")
+		Dim fields() As String
+		fields = Split(Tline, "|")
 		For x = 2 To 33
 			Select Case x
 				Case 2
-					_TextPN_2.Text = temp2(0)
+					_TextPN_2.Text = fields(0)
 				Case 3
-					_TextPN_3.Text = temp2(1)
+					_TextPN_3.Text = fields(1)
 				Case 4
-					_TextPN_4.Text = temp2(2)
+					_TextPN_4.Text = fields(2)
 				Case 5
-					_TextPN_5.Text = temp2(3)
+					_TextPN_5.Text = fields(3)
 				Case 6
-					_TextPN_6.Text = temp2(4)
+					_TextPN_6.Text = fields(4)
 				Case 7
-					_TextPN_7.Text = temp2(5)
+					_TextPN_7.Text = fields(5)
 				Case 8
-					_TextPN_8.Text = temp2(6)
+					_TextPN_8.Text = fields(6)
 				Case 9
-					_TextPN_9.Text = temp2(7)
+					_TextPN_9.Text = fields(7)
 				Case 10
-					_TextPN_10.Text = temp2(8)
+					_TextPN_10.Text = fields(8)
 				Case 11
-					_TextPN_11.Text = temp2(9)
+					_TextPN_11.Text = fields(9)
 				Case 12
-					_TextPN_12.Text = temp2(10)
+					_TextPN_12.Text = fields(10)
 				Case 13
-					_TextPN_13.Text = temp2(11)
+					_TextPN_13.Text = fields(11)
 				Case 14
-					_TextPN_14.Text = temp2(12)
+					_TextPN_14.Text = fields(12)
 				Case 15
-					_TextPN_15.Text = temp2(13)
+					_TextPN_15.Text = fields(13)
 				Case 16
-					_TextPN_16.Text = temp2(14)
+					_TextPN_16.Text = fields(14)
 				Case 17
-					_TextPN_17.Text = temp2(15)
+					_TextPN_17.Text = fields(15)
 				Case 18
-					_TextPN_18.Text = temp2(16)
+					_TextPN_18.Text = fields(16)
 				Case 19
-					_TextPN_19.Text = temp2(17)
+					_TextPN_19.Text = fields(17)
 				Case 20
-					_TextPN_20.Text = temp2(18)
+					_TextPN_20.Text = fields(18)
 				Case 21
-					_TextPN_21.Text = temp2(19)
+					_TextPN_21.Text = fields(19)
 				Case 22
-					_TextPN_22.Text = temp2(20)
+					_TextPN_22.Text = fields(20)
 				Case 23
-					_TextPN_23.Text = temp2(21)
+					_TextPN_23.Text = fields(21)
 				Case 24
-					_TextPN_24.Text = temp2(22)
+					_TextPN_24.Text = fields(22)
 				Case 25
-					_TextPN_25.Text = temp2(23)
+					_TextPN_25.Text = fields(23)
 				Case 26
-					_TextPN_26.Text = temp2(24)
+					_TextPN_26.Text = fields(24)
 				Case 27
-					_TextPN_27.Text = temp2(25)
+					_TextPN_27.Text = fields(25)
 				Case 28
-					_TextPN_28.Text = temp2(26)
+					_TextPN_28.Text = fields(26)
 				Case 29
-					_TextPN_29.Text = temp2(27)
+					_TextPN_29.Text = fields(27)
 				Case 30
-					_TextPN_30.Text = temp2(28)
+					_TextPN_30.Text = fields(28)
 				Case 31
-					_TextPN_31.Text = temp2(29)
+					_TextPN_31.Text = fields(29)
 				Case 32
-					_TextPN_32.Text = temp2(30)
+					_TextPN_32.Text = fields(30)
 				Case 33
-					_TextPN_33.Text = temp2(31)
+					_TextPN_33.Text = fields(31)
 			End Select
 		Next x
 	End Sub
