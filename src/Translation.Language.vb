@@ -15,13 +15,13 @@ Partial Public Class Translation
 				FileOpen(2, App_Path & "Config\language", OpenMode.Input)
 				Do Until EOF(2)
 					Dim Readline As String
-					Dim temp() As String
+					Dim fields() As String
 					Readline = LineInput(2)
-					temp = Split(Readline, "|")
+					fields = Split(Readline, "|")
 					' Lines naming English are skipped, so the combo keeps its designer text for
 					' them. Otherwise the last non-English line wins.
-					If temp(0) <> "English" Then
-						GroupList.Text = temp(0)
+					If fields(0) <> "English" Then
+						GroupList.Text = fields(0)
 					End If
 				Loop 
 				FileClose(2)
@@ -35,77 +35,77 @@ Partial Public Class Translation
 				FileOpen(1, App_Path & "Config\treport", OpenMode.Input)
 				Do Until EOF(1)
 					Dim Readline As String
-					Dim temp() As String
+					Dim fields() As String
 					Readline = LineInput(1)
 					' A line is "id|…|label"; the id picks the box and the third field is its
 					' text. Ids outside 2–33 are ignored. A matching line with fewer than three
 					' fields raises an error, since this method has no error handler.
-					temp = Split(Readline, "|")
-					Select Case temp(0)
+					fields = Split(Readline, "|")
+					Select Case fields(0)
 						Case "2"
-							_TextPN_2.Text = temp(2)
+							_TextPN_2.Text = fields(2)
 						Case "3"
-							_TextPN_3.Text = temp(2)
+							_TextPN_3.Text = fields(2)
 						Case "4"
-							_TextPN_4.Text = temp(2)
+							_TextPN_4.Text = fields(2)
 						Case "5"
-							_TextPN_5.Text = temp(2)
+							_TextPN_5.Text = fields(2)
 						Case "6"
-							_TextPN_6.Text = temp(2)
+							_TextPN_6.Text = fields(2)
 						Case "7"
-							_TextPN_7.Text = temp(2)
+							_TextPN_7.Text = fields(2)
 						Case "8"
-							_TextPN_8.Text = temp(2)
+							_TextPN_8.Text = fields(2)
 						Case "9"
-							_TextPN_9.Text = temp(2)
+							_TextPN_9.Text = fields(2)
 						Case "10"
-							_TextPN_10.Text = temp(2)
+							_TextPN_10.Text = fields(2)
 						Case "11"
-							_TextPN_11.Text = temp(2)
+							_TextPN_11.Text = fields(2)
 						Case "12"
-							_TextPN_12.Text = temp(2)
+							_TextPN_12.Text = fields(2)
 						Case "13"
-							_TextPN_13.Text = temp(2)
+							_TextPN_13.Text = fields(2)
 						Case "14"
-							_TextPN_14.Text = temp(2)
+							_TextPN_14.Text = fields(2)
 						Case "15"
-							_TextPN_15.Text = temp(2)
+							_TextPN_15.Text = fields(2)
 						Case "16"
-							_TextPN_16.Text = temp(2)
+							_TextPN_16.Text = fields(2)
 						Case "17"
-							_TextPN_17.Text = temp(2)
+							_TextPN_17.Text = fields(2)
 						Case "18"
-							_TextPN_18.Text = temp(2)
+							_TextPN_18.Text = fields(2)
 						Case "19"
-							_TextPN_19.Text = temp(2)
+							_TextPN_19.Text = fields(2)
 						Case "20"
-							_TextPN_20.Text = temp(2)
+							_TextPN_20.Text = fields(2)
 						Case "21"
-							_TextPN_21.Text = temp(2)
+							_TextPN_21.Text = fields(2)
 						Case "22"
-							_TextPN_22.Text = temp(2)
+							_TextPN_22.Text = fields(2)
 						Case "23"
-							_TextPN_23.Text = temp(2)
+							_TextPN_23.Text = fields(2)
 						Case "24"
-							_TextPN_24.Text = temp(2)
+							_TextPN_24.Text = fields(2)
 						Case "25"
-							_TextPN_25.Text = temp(2)
+							_TextPN_25.Text = fields(2)
 						Case "26"
-							_TextPN_26.Text = temp(2)
+							_TextPN_26.Text = fields(2)
 						Case "27"
-							_TextPN_27.Text = temp(2)
+							_TextPN_27.Text = fields(2)
 						Case "28"
-							_TextPN_28.Text = temp(2)
+							_TextPN_28.Text = fields(2)
 						Case "29"
-							_TextPN_29.Text = temp(2)
+							_TextPN_29.Text = fields(2)
 						Case "30"
-							_TextPN_30.Text = temp(2)
+							_TextPN_30.Text = fields(2)
 						Case "31"
-							_TextPN_31.Text = temp(2)
+							_TextPN_31.Text = fields(2)
 						Case "32"
-							_TextPN_32.Text = temp(2)
+							_TextPN_32.Text = fields(2)
 						Case "33"
-							_TextPN_33.Text = temp(2)
+							_TextPN_33.Text = fields(2)
 					End Select
 				Loop 
 				FileClose(1)
