@@ -12,7 +12,6 @@ Partial Public Class Translation
         Dim myTables As CrystalDecisions.CrystalReports.Engine.Tables
         Dim myConnectionInfo As CrystalDecisions.Shared.ConnectionInfo
         Dim myTableLogonInfo As CrystalDecisions.Shared.TableLogOnInfo
-        Dim Test As Boolean
 
         Me.Cursor = Cursors.WaitCursor
         TextBox6.Text = "Please wait..."
@@ -34,8 +33,7 @@ Partial Public Class Translation
                 myTable.ApplyLogOnInfo(myTableLogonInfo)
 
                 Try
-                    Test = myTable.TestConnectivity
-                    If Test Then
+                    If myTable.TestConnectivity Then
                         TextBox6.Text = "Connection OK"
                     Else
                         TextBox6.Text = "Connection Failed"
